@@ -26,7 +26,7 @@ Public Class Small_PENIS
                 ' Each shake nets zero movement, so the form ends where it started.
                 Left = Left + 8 ' then back to the right
                 ' make sound every 700 shakes
-                If Math.IEEERemainder(ShakeCount, 700) = 0 Then
+                If ShakeCount Mod 700 = 0 Then
                     tappingSound.Play()
                 End If
                 ShakeCount += 1
@@ -49,7 +49,7 @@ Public Class Small_PENIS
                 Left = Left - 8 ' shake the form to the left
                 Left = Left + 8 ' then back to the right
                 ' make sound every 700 shakes
-                If Math.IEEERemainder(ShakeCount, 700) = 0 Then
+                If ShakeCount Mod 700 = 0 Then
                     tappingSound.Play()
                 End If
                 ShakeCount += 1
